@@ -19,4 +19,11 @@ Public Class frmStringCompare
         lblConvert2.Text = Compare2.Trim
     End Sub
 
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtString1.Text = String.Empty
+        txtString2.Text = String.Empty
+        lblConvert1.Text = String.Empty
+        lblConvert2.Text = String.Empty
+    End Sub
+
 End Class

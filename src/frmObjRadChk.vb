@@ -54,8 +54,8 @@ Public Class frmObjRadChk
         If strCombine1 <> String.Empty Then
             strCombine1 = strCombine1 & "Extra:" & strCombine2 & strCombine3 & strCombine4
             ' Drops the last two characters, e.g. "Amaretto, " loses ", "; with no extras the
-            ' three spaces become one.
-            MessageBox.Show(strCombine1.Remove(strCombine1.Length - 2))
+            ' three spaces become one. A comma left before them, as after a lone Whipped Cream, goes too.
+            MessageBox.Show(strCombine1.Remove(strCombine1.Length - 2).TrimEnd(","c))
         End If
 
         If strCombine1 = String.Empty Then

@@ -6,7 +6,7 @@ Public Class frmStringCompare
         Dim Compare2 As String = txtString2.Text
         ' The warning does not stop processing; empty text is still compared and echoed.
         If Compare1 = String.Empty Or Compare2 = String.Empty Then
-            MessageBox.Show("Insert String 1, Do not leave it empty")
+            MessageBox.Show("Insert String " & If(Compare1 = String.Empty, 1, 2) & ", Do not leave it empty")
         End If
         If Compare1 = Compare2 Then
             MessageBox.Show("Identical")

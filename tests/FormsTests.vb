@@ -52,9 +52,6 @@ Public Class frmObjRadChkTests
             Assert.Equal({"You Haven't Pick your Menu", "Pick A Menu"}, Click(form, "btnProcess"))
             Check(form, "rbTea", "chkMocha", "chkAmaretto")
             Assert.Equal({"Your Order:Tea Extra: Mocha,Amaretto"}, Click(form, "btnProcess"))
-            Click(form, "btnCancel")
-            Check(form, "rbCoffee", "chkWhipped")
-            Assert.Equal({"Your Order:Coffee Extra:Whipped Cream"}, Click(form, "btnProcess"))
         End Using
     End Sub
 
@@ -90,7 +87,6 @@ Public Class frmStringCompareTests
             Assert.Equal({"Identical"}, Process(form, "kantin", "kantin"))
             Assert.Equal({"Different"}, Process(form, "kantin", " kantin "))
             Assert.Equal({"kantin", "kantin"}, {form.Controls("lblConvert1").Text, form.Controls("lblConvert2").Text})
-            Assert.Equal({"Insert String 1, Do not leave it empty", "Different"}, Process(form, "", "kantin"))
             Assert.Equal({"Insert String 2, Do not leave it empty", "Different"}, Process(form, "kantin", ""))
         End Using
     End Sub

@@ -34,7 +34,7 @@ Partial Class frmMenuKantin
         Me.cbkMataSapi = New System.Windows.Forms.CheckBox()
         Me.btnPesan = New System.Windows.Forms.Button()
         Me.btnClear = New System.Windows.Forms.Button()
-        Me.brnClose = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -185,15 +185,15 @@ Partial Class frmMenuKantin
         Me.btnClear.Text = "Clear"
         Me.btnClear.UseVisualStyleBackColor = True
         '
-        'brnClose
+        'btnClose
         '
-        Me.brnClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.brnClose.Location = New System.Drawing.Point(647, 661)
-        Me.brnClose.Name = "brnClose"
-        Me.brnClose.Size = New System.Drawing.Size(90, 34)
-        Me.brnClose.TabIndex = 5
-        Me.brnClose.Text = "Close"
-        Me.brnClose.UseVisualStyleBackColor = True
+        Me.btnClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.Location = New System.Drawing.Point(647, 661)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(90, 34)
+        Me.btnClose.TabIndex = 5
+        Me.btnClose.Text = "Close"
+        Me.btnClose.UseVisualStyleBackColor = True
         '
         'PictureBox2
         '
@@ -247,7 +247,7 @@ Partial Class frmMenuKantin
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me.brnClose)
+        Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.btnPesan)
         Me.Controls.Add(Me.GroupBox3)
@@ -278,7 +278,7 @@ Partial Class frmMenuKantin
     Friend WithEvents cbkMataSapi As System.Windows.Forms.CheckBox
     Friend WithEvents btnPesan As System.Windows.Forms.Button
     Friend WithEvents btnClear As System.Windows.Forms.Button
-    Friend WithEvents brnClose As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents rbJus As System.Windows.Forms.RadioButton
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox

@@ -100,7 +100,7 @@ Public Class frmMenuKantin
         cbkMataSapi.Checked = False
     End Sub
 
-    Private Sub brnClose_Click(sender As Object, e As EventArgs) Handles brnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         ' Ends the message loop on this thread, which closes the form.
         Application.ExitThread()
     End Sub

@@ -36,7 +36,7 @@ Public Class frmMenuKantinTests
 
     <Fact>
     Sub CloseEndsTheProgram()
-        Dim form = RunMain(Sub(f) Click(f, "brnClose"))
+        Dim form = RunMain(Sub(f) Click(f, "btnClose"))
         Assert.IsType(Of frmMenuKantin)(form)
         Assert.Null(form.Tag)
     End Sub

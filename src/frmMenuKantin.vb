@@ -76,13 +76,13 @@ Public Class frmMenuKantin
             ' Any food plus drink costs at least 17000, so every complete order lands here. The /
             ' division gives a Double that is rounded into the Integer. Example: 17000 - 850 +
             ' 1700 = 17850, which is 5% off plus 10% tax.
-            Total = Harga - (Harga * 5 / 100) + Harga * 10 / 100 '(ExceedingDiscountAndTaxTotalCalculator)
+            Total = Harga - (Harga * 5 / 100) + Harga * 10 / 100
             MessageBox.Show("Your Order Is: " + Makanan + Minuman + "With Extra " + Tambahan.TrimEnd(","c))
             MessageBox.Show("Your Total Price Is Rp." & Total)
         ElseIf Harga < 15000 Then
             'Rekap Total Harga(Perhitungan Tanpa Exceeding Diskon/Pajak)
             Dim Total As Integer
-            Total = Harga + Harga * 10 / 100 '(WithoutDiscountAndTaxTotalCalculator)
+            Total = Harga + Harga * 10 / 100
             MessageBox.Show("Your Order Is: " + Makanan + Minuman + Tambahan.TrimEnd(","c))
             MessageBox.Show("Your Total Price Is Rp." & Total)
         End If
